@@ -6,9 +6,6 @@ using System.Windows;
 using System.Windows.Forms;
 using System.ComponentModel;
 using System.Xml;
-using Tags;
-using AHDoperator;
-using AHDcntPl;
 
 namespace DortaVia
 {

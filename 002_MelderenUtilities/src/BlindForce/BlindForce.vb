@@ -143,7 +143,7 @@ Public MustInherit Class ProbabilityContainer(Of fixed As New, distributed)
     End Sub
 
     Private m_DistributedObject As distributed
-    Public Overridable Property DistributedObject() As distributed
+    Public Overridable Property DistributedObject() As distributed Implements iContainer(Of fixed, distributed).DistributedObject
         Get
             Return m_DistributedObject
         End Get

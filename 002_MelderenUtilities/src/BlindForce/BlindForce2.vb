@@ -150,7 +150,7 @@ Public MustInherit Class ProbabilityContainer2(Of fixed As New, distributed)
     End Sub
 
     Private m_DistributedObject As distributed
-    Public Overridable Property DistributedObject() As distributed
+    Public Overridable Property DistributedObject() As distributed Implements iContainer2(Of fixed, distributed).DistributedObject
         Get
             Return m_DistributedObject
         End Get

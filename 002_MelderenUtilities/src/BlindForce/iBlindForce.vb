@@ -5,6 +5,10 @@ Namespace BlindForce
         ''' Returns the candidate distributed values this container can take.
         ''' </summary>
         Function GetPossibilities() As IList(Of distributed)
+        ''' <summary>
+        ''' The possibility that a search has placed in this container, Nothing once it is cleared.
+        ''' </summary>
+        Property DistributedObject() As distributed
     End Interface
     Public Interface iContainer2(Of [fixed], distributed)
         Inherits iContainer(Of [fixed], distributed)

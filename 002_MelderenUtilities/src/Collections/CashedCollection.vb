@@ -24,7 +24,7 @@ Namespace Collections
         ''' Rebuilds the copy from scratch. Call it after the source has changed through other
         ''' references.
         ''' </summary>
-        Sub Refresh()
+        Sub Refresh() Implements iCashedCollection(Of t, parentObject).Refresh
             Dim i As t
 
             m_Cash.Clear()
@@ -132,7 +132,7 @@ Namespace Collections
 
             Refresh()
         End Sub
-        Sub Refresh()
+        Sub Refresh() Implements iCashedCollection(Of t).Refresh
             Dim i As t
 
             m_Cash.Clear()

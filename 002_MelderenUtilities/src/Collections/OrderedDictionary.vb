@@ -153,48 +153,15 @@ Namespace Collections
         End Sub
 
         ''' <summary>
-        ''' The underlying SortedDictionary will become invalid ,Update it after calling this function
+        ''' Removes the entries from startIndex to endIndex, both included, one at a time through
+        ''' RemoveAt, so the first-index map stays valid.
         ''' </summary>
         ''' <param name="startIndex">top index of startGrade</param>
         ''' <param name="endIndex">bottom index of endGrade</param>
         Public Function RemoveRange(ByVal startIndex As Integer, ByVal endIndex As Integer) As Boolean
-            Dim startGrade As Integer = m_List.Item(startIndex).Grade
-            Dim endGrade As Integer = m_List.Item(endIndex).Grade
-            Dim startOnlyElement As Boolean = Me.IsOnlyGroupElement(startGrade, startIndex)
-            Dim endOnlyElement As Boolean = Me.IsOnlyGroupElement(endGrade, endIndex)
-            Dim isNowRemoving As Boolean
-            Dim indexesList As New List(Of Integer)
-            ' Walks grades in ascending order from startGrade. Grades strictly between the two
-            ' boundaries are dropped. startGrade and endGrade are dropped only when the boundary
-            ' entry is the only one of its grade.
-            For Each kv As KeyValuePair(Of Integer, Integer) In m_GradesIndexDic
-                If isNowRemoving Then
-                    If kv.Key = endGrade Then
-                        If endOnlyElement Then
-                            indexesList.Add(kv.Key)
-                        End If
-                        Exit For
-                    Else
-                        indexesList.Add(kv.Key)
-                    End If
-                Else
-                    If kv.Key = startGrade Then
-                        If startOnlyElement Then
-                            indexesList.Add(kv.Key)
-                            If kv.Key = endGrade Then Exit For
-                        End If
-                        isNowRemoving = True
-                    End If
-                End If
+            For g As Integer = startIndex To endIndex
+                Me.RemoveAt(startIndex)
             Next
-            For g As Integer = 0 To indexesList.Count - 1
-                m_GradesIndexDic.Remove(indexesList(g))
-            Next
-            ' Removes endIndex - startIndex entries. For example, RemoveRange(0, 2) removes
-            ' indexes 0 and 1.
-            Dim countToRemove As Integer = endIndex - startIndex
-            m_List.RemoveRange(startIndex, countToRemove)
-            Me.UpdateGradesIndexDic(startGrade, -1)
         End Function
 
         Public Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of ItemGrade(Of t)) Implements System.Collections.Generic.IEnumerable(Of ItemGrade(Of t)).GetEnumerator

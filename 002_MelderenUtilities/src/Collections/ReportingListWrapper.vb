@@ -34,7 +34,9 @@ Namespace Collections
 
         Public Overrides Function Remove(ByVal item As t) As Boolean
             Dim index As Integer = UnderlyingList.IndexOf(item)
-            Return MyBase.Remove(item)
+            Dim removed As Boolean = MyBase.Remove(item)
+            Me.InnerReportReceiver.ItemRemoved(New ReportingListReport(Of t)(index, item))
+            Return removed
         End Function
 
         Public Overrides Sub RemoveAt(ByVal index As Integer)

@@ -40,7 +40,7 @@ Namespace Collections
 
         Private Function GetItemList() As List(Of t)
             Dim list As New List(Of t)
-            For Each itm As t In m_Col
+            For Each itm As t In Me
                 list.Add(itm)
             Next
             Return list

@@ -3,6 +3,9 @@ Namespace Collections
     Public Interface iCashedCollection(Of T)
         Inherits ICollection(Of T)
 
+        ReadOnly Property Comparer() As Compare(Of T)
+        ReadOnly Property SourceCollection() As ICollection(Of T)
+
         ''' <summary>
         ''' Refresh rebuilds the cached contents from the underlying source collection.
         ''' </summary>
@@ -11,6 +14,10 @@ Namespace Collections
 
     Public Interface iCashedCollection(Of T, parentObject)
         Inherits ICollection(Of T)
+
+        ReadOnly Property Comparer() As Compare(Of T, parentObject)
+        ReadOnly Property SourceCollection() As ICollection(Of T)
+        ReadOnly Property Parent() As parentObject
         Sub Refresh()
     End Interface
 

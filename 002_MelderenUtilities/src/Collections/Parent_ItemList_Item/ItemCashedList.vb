@@ -12,6 +12,12 @@ Public MustInherit Class ItemCashedList(Of t)
 
     End Sub
 
+    ''' <summary>
+    ''' Called after each change made through this list; only the derived class knows the other
+    ''' views of the item.
+    ''' </summary>
+    Protected MustOverride Sub RefreshOtherDTSPcs(ByVal item As t)
+
     Public Overrides Sub Add(ByVal item As t)
 
         MyBase.Add(item)

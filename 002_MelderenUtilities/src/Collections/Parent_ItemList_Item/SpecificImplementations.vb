@@ -23,7 +23,7 @@ Namespace Collections.Parent_ItemList_Item
 
     End Class
     <Serializable()> Public MustInherit Class MultipleParentsCashedView(Of t)
-        Inherits SingleParentCashedView(Of t)
+        Inherits ItemCashedList(Of t)
         Implements iStorageLogic(Of t, MultipleParentsItemList(Of t))
 
         Protected MustOverride Sub RemoveItemFromOtherItemLists(ByVal item As t)
