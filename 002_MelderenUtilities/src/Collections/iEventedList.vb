@@ -1,10 +1,10 @@
 Namespace Collections
 
+    ''' <summary>
+    ''' The events of iEventedCollection on a list, whose event arguments also carry the index.
+    ''' </summary>
     Public Interface iEventedList(Of t, eventArguments As iListItemEventArgs(Of t))
-        Inherits IList(Of t)
-        Event ItemAdded As ItemAddedRemovedHandler(Of t, eventArguments)
-        Event ItemRemoved As ItemAddedRemovedHandler(Of t, eventArguments)
-        Event Cleared As ClearedEventHandler
+        Inherits IList(Of t), iEventedCollection(Of t, eventArguments)
     End Interface
 
     Public Interface iEventedList(Of t)
