@@ -101,6 +101,9 @@ Public Class CollectionsTests
         Assert.True(sorted.TryAdd(20))
         Assert.Throws(Of Exception)(Sub() sorted.Add(10))
         Assert.Equal({10, 20, 30}, source)
+        Assert.True(sorted.Remove(20))
+        Assert.False(sorted.Remove(20))
+        Assert.Equal({10, 30}, source)
     End Sub
 
     <Fact>
@@ -142,6 +145,13 @@ Public Class CollectionsTests
         parentViews.ForEach(Sub(view) view.Refresh())
         Assert.All(views, Sub(view) Assert.Equal({"B", "C", "A"}, view))
         Assert.All(parentViews, Sub(view) Assert.Equal({"B", "A"}, view))
+        Assert.True(parentViews(1).Remove("A"))
+        Assert.False(parentViews(1).Remove("A"))
+        ' Clear takes only the snapshot's items out of the source.
+        parentViews(0).Clear()
+        Assert.Equal({"a", "C"}, source)
+        views(0).Clear()
+        Assert.Equal({"a"}, source)
     End Sub
 
     <Fact>
@@ -151,7 +161,8 @@ Public Class CollectionsTests
         Dim unique As New CashedUniqueList(Of String)(source, AddressOf Upper)
         collection.Remove("A")
         Assert.Equal({"A", "B"}, collection)
-        unique.Remove("B")
+        Assert.True(unique.Remove("B"))
+        Assert.False(unique.Remove("B"))
         Assert.Equal({"A"}, unique)
         Assert.Empty(source)
         collection.Refresh()
@@ -167,8 +178,10 @@ Public Class CollectionsTests
         view.Item(2) = "F"
         view.RemoveAt(0)
         view.Insert(0, "G")
-        Assert.Equal({"G", "a", "c", "E", "F"}, source)
-        Assert.Equal({"G", "E", "F"}, view)
+        Assert.True(view.Remove("E"))
+        Assert.False(view.Remove("E"))
+        Assert.Equal({"G", "a", "c", "F"}, source)
+        Assert.Equal({"G", "F"}, view)
     End Sub
 
     <Fact>
@@ -179,12 +192,14 @@ Public Class CollectionsTests
         dictionary.Add("z", 2)
         dictionary.Add("w", 3)
         Assert.Equal("y1 z2 x2 w3", Items(dictionary))
-        dictionary.Remove("z")
+        Assert.True(dictionary.Remove("z"))
         dictionary.RemoveAt(0)
         dictionary.Add("v", 2)
         dictionary.Add("u", 1)
         dictionary.Add("t", 3)
         Assert.Equal("u1 v2 x2 t3 w3", Items(dictionary))
+        Assert.True(CType(dictionary, ICollection(Of ItemGrade(Of String))).Remove(dictionary(1)))
+        Assert.Equal("u1 x2 t3 w3", Items(dictionary))
     End Sub
 
     <Fact>

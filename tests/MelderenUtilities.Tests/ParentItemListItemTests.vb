@@ -138,7 +138,7 @@ Public Class ParentItemListItemTests
     Public Sub MultipleParentsCashedViewDeleteDetachesTheItemEverywhere()
         Dim source As New List(Of String)({"a", "b"})
         Dim view As New CashedView(source)
-        view.Delete("a")
+        Assert.True(view.Delete("a"))
         Assert.Equal({"b"}, view)
         Assert.Equal({"b"}, source)
         Assert.Equal({"a"}, view.Detached)

@@ -42,8 +42,7 @@ Namespace Collections
         End Sub
 
         Public Sub Clear() Implements System.Collections.Generic.ICollection(Of t).Clear
-            ' A snapshot is looped over because removing from the source during its own
-            ' enumeration would invalidate the enumerator.
+            ' Only the items of the copy leave the source; those the comparer rejects stay.
             Dim itmList As List(Of t) = GetItemList()
             For Each subject As t In itmList
 
@@ -53,7 +52,7 @@ Namespace Collections
         End Sub
         Private Function GetItemList() As List(Of t)
             Dim list As New List(Of t)
-            For Each itm As t In UnderlyingCollection
+            For Each itm As t In m_Cash
                 list.Add(itm)
             Next
             Return list
@@ -159,7 +158,7 @@ Namespace Collections
         End Sub
         Private Function GetItemList() As List(Of t)
             Dim list As New List(Of t)
-            For Each itm As t In UnderlyingCollection
+            For Each itm As t In m_Cash
                 list.Add(itm)
             Next
             Return list

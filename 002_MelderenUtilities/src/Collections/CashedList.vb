@@ -90,7 +90,7 @@ Namespace Collections
 
         Public Function Remove(ByVal item As t) As Boolean Implements System.Collections.Generic.ICollection(Of t).Remove
             m_SourceCollection.Remove(item)
-            m_Cash.Remove(item)
+            Return m_Cash.Remove(item)
         End Function
 
         Public Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements System.Collections.Generic.IEnumerable(Of t).GetEnumerator
@@ -205,7 +205,7 @@ Namespace Collections
 
         Public Overridable Function Remove(ByVal item As t) As Boolean Implements System.Collections.Generic.ICollection(Of t).Remove
             m_SourceCollection.Remove(item)
-            LocalCash.Remove(item)
+            Return LocalCash.Remove(item)
         End Function
 
         Public Overridable Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements System.Collections.Generic.IEnumerable(Of t).GetEnumerator
@@ -317,7 +317,7 @@ Namespace Collections
 
         Public Overridable Function Remove(ByVal item As t) As Boolean Implements System.Collections.Generic.ICollection(Of t).Remove
             m_SourceList.Remove(item)
-            LocalCash.Remove(item)
+            Return LocalCash.Remove(item)
         End Function
 
         Public Overridable Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements System.Collections.Generic.IEnumerable(Of t).GetEnumerator

@@ -109,6 +109,7 @@ Namespace Collections
         Private Function Remove(ByVal item As ItemGrade(Of t)) As Boolean Implements System.Collections.Generic.ICollection(Of ItemGrade(Of t)).Remove
             Dim index As Integer = Me.IndexOf(item)
             Me.RemoveAt(index)
+            Return True
         End Function
 
         ''' <summary>
@@ -119,6 +120,7 @@ Namespace Collections
             ' m_List.Item(-1).
             Dim index As Integer = Me.IndexOf(item)
             Me.RemoveAt(index)
+            Return True
         End Function
 
         ''' <summary>

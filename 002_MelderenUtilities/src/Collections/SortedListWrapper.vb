@@ -72,7 +72,7 @@ Namespace Collections
         End Property
 
         Public Overridable Function Remove(ByVal item As t) As Boolean Implements System.Collections.Generic.ICollection(Of t).Remove
-            UnderlyingList.Remove(item)
+            Return UnderlyingList.Remove(item)
         End Function
 
         Public Overridable Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements System.Collections.Generic.IEnumerable(Of t).GetEnumerator
