@@ -37,11 +37,13 @@ namespace DortaVia
 			set
 			{
 				_SubtitleFormat = value;
-				// Clearing first keeps the extension from piling up as extra columns on repeated
-				// sets.
+				// Clearing first keeps the columns from piling up on repeated sets; they are added
+				// back in the constructor's order.
 				SubItems.Clear();
 				Text = _SubtitleFormat.ExtensionDescription;
 				SubItems.Add(_SubtitleFormat.Extension);
+				SubItems.Add(_SubtitleFormat.HasData ? "Yes" : "No");
+				SubItems.Add(_SubtitleFormat.HasFrameRate ? "Yes" : "No");
 			}
 		}
 

@@ -1083,9 +1083,9 @@ namespace DortaVia
             if (File.Exists(_LanguagePath))
             {
                 #region Read Xml
-                // The reader is closed on each normal path, but not if a read throws on a
-                // malformed file.
-                XmlReader XMLLanguageFile = XmlReader.Create(_LanguagePath);
+                // The using block closes the reader also when a read throws on a malformed file.
+                using (XmlReader XMLLanguageFile = XmlReader.Create(_LanguagePath))
+                {
 
                 // The first Read lands on the XML declaration that XmlWriter writes by default;
                 // the second reaches the root element. A file without a declaration would leave
@@ -2251,6 +2251,7 @@ namespace DortaVia
                         _Ok = true;
                 }
                 XMLLanguageFile.Close();
+                }
                 #endregion
             }
             else

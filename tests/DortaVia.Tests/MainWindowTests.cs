@@ -23,7 +23,11 @@ namespace DortaVia.Tests
 		[Fact]
 		public void FormatRowsShowTheFormatAndItsData()
 		{
-			Assert.Equal(new[] { "Test format", "tst", "Yes", "No" }, Columns(new SubtitleFormatListViewItem(new Formatwrapper(typeof(TestFormat)))));
+			string[] columns = { "Test format", "tst", "Yes", "No" };
+			SubtitleFormatListViewItem row = new SubtitleFormatListViewItem(new Formatwrapper(typeof(TestFormat)));
+			Assert.Equal(columns, Columns(row));
+			row.SubtitleFormat = new Formatwrapper(typeof(TestFormat));
+			Assert.Equal(columns, Columns(row));
 			Assert.Equal(new[] { "Title", "Value" }, Columns(new SubtitleFormatDataListViewItem(new SubtitleData("Title") { Value = "Value" })));
 		}
 
