@@ -84,9 +84,12 @@ Public Class BlindForceTests
     Public Sub EveryCombinationReachesTheBuffer(ByVal enhanced As Boolean)
         Dim line() As Slot = {New Slot("a", "b"), New Slot("1", "2", "3")}
         Dim buffer As New Recorder(Of Slot)
-        NewSearch(enhanced, New Controller()).Start(line, buffer)
-        Assert.Equal(AllSix, buffer.Rows)
+        Dim search As iBlindForce(Of Object, String, Slot) = NewSearch(enhanced, New Controller())
+        search.Start(line, buffer)
         Assert.All(line, Sub(slot) Assert.Null(slot.DistributedObject))
+        ' The same instance runs a second search.
+        search.Start(line, buffer)
+        Assert.Equal(AllSix.Concat(AllSix), buffer.Rows)
     End Sub
 
     <Theory, InlineData(False), InlineData(True)>
@@ -101,12 +104,13 @@ Public Class BlindForceTests
     Public Sub SearchTwoSetsEachSlotsFirstPossibilityApartAndResetsItAfterTheLast(ByVal enhanced As Boolean)
         Dim letters As New Slot2("a", "b"), digits As New Slot2("1", "2", "3"), empty As New Slot2()
         Dim buffer As New Recorder(Of Slot2)
-        NewSearch2(enhanced, New Controller()).Start({letters, digits}, buffer)
+        Dim search As iBlindForce2(Of Object, String, Slot2) = NewSearch2(enhanced, New Controller())
+        search.Start({letters, digits}, buffer)
         Assert.Equal(AllSix, buffer.Rows)
         Assert.Equal({"first a", "reset"}, letters.Log)
         Assert.Equal({"first 1", "reset", "first 1", "reset"}, digits.Log)
 
-        NewSearch2(enhanced, New Controller()).Start({New Slot2("a"), empty}, buffer)
+        search.Start({New Slot2("a"), empty}, buffer)
         Assert.Equal(6, buffer.Count)
         Assert.Empty(empty.Log)
     End Sub

@@ -49,7 +49,10 @@ Public Class CollectionsTests
         list.RemoveAt(1)
         list(0) = "d"
         list.Clear()
-        Assert.Equal({"added 0 a", "added 1 b", "added 1 c", "removed 0 a", "removed 1 b", "replaced 0 d", "cleared"}, log.Entries)
+        list.Add("e")
+        list.Add("e")
+        Assert.False(list.Remove("x"))
+        Assert.Equal({"added 0 a", "added 1 b", "added 1 c", "removed 0 a", "removed 1 b", "replaced 0 d", "cleared", "added 0 e", "added 1 e"}, log.Entries)
     End Sub
 
     <Fact>
@@ -62,6 +65,7 @@ Public Class CollectionsTests
         bag.Add("a")
         bag.Add("b")
         bag.Remove("a")
+        Assert.False(bag.Remove("x"))
         bag.Clear()
         Assert.Equal({"added a", "added b", "removed a", "cleared"}, log)
     End Sub
@@ -83,12 +87,20 @@ Public Class CollectionsTests
             list.Add("b")
             list.Insert(1, "c")
             list.Remove("b")
+            list.Remove("x")
             list.RemoveAt(0)
             list.Clear()
         Next
         Dim once() As String = {"added a0", "added b1", "added c1", "removed b2", "removed a0"}
         Assert.Equal(once.Concat({"cleared"}).Concat(once), log)
         Assert.Empty(source)
+
+        Dim untyped As New ArrayList
+        Dim objects As New EventedListWrapper(untyped)
+        objects.Add("e")
+        objects.Insert(0, "d")
+        Assert.True(objects.Remove("e"))
+        Assert.Equal(New Object() {"d"}, untyped.ToArray())
     End Sub
 
     <Fact>
@@ -122,6 +134,7 @@ Public Class CollectionsTests
         Dim source As New List(Of Integer)({1, 2, 3, 4})
         Dim evens As New VirtualCollection(Of Integer, Integer)(source, 2, Function(item, divisor) item Mod divisor = 0)
         Assert.Equal({2, 4}, evens)
+        Assert.False(evens.Contains(1))
         source.Add(6)
         Assert.Equal(3, evens.Count)
         evens.Clear()
@@ -180,8 +193,9 @@ Public Class CollectionsTests
         view.Insert(0, "G")
         Assert.True(view.Remove("E"))
         Assert.False(view.Remove("E"))
-        Assert.Equal({"G", "a", "c", "F"}, source)
-        Assert.Equal({"G", "F"}, view)
+        view.Insert(view.Count, "H")
+        Assert.Equal({"G", "a", "c", "F", "H"}, source)
+        Assert.Equal({"G", "F", "H"}, view)
     End Sub
 
     <Fact>
@@ -193,6 +207,8 @@ Public Class CollectionsTests
         dictionary.Add("w", 3)
         Assert.Equal("y1 z2 x2 w3", Items(dictionary))
         Assert.True(dictionary.Remove("z"))
+        Assert.False(dictionary.Remove("z"))
+        Assert.False(CType(dictionary, ICollection(Of ItemGrade(Of String))).Remove(New ItemGrade(Of String)("z", 2)))
         dictionary.RemoveAt(0)
         dictionary.Add("v", 2)
         dictionary.Add("u", 1)

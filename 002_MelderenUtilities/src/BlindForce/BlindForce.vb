@@ -41,10 +41,12 @@ Public Class BlindForce(Of fixedObject, distributedObject, container As iContain
             Dim possibilitiesCount As Integer = possibilities.Count
             For i As Integer = 0 To possibilitiesCount - 1
                 conItem.DistributedObject = possibilities(i)
-                ' Each increment here is matched by the decrement at the end of the recursive
-                ' call, so every pass of the loop starts from this same slot.
+                ' Each increment here is matched by the decrement after the recursive call, also
+                ' when that call returns on a cancellation, so every pass of the loop starts from
+                ' this same slot and a finished search leaves the index at 0 for the next one.
                 m_ProbabilityLineIndex += 1
                 Me.Start(probabilityLine, buffer)
+                m_ProbabilityLineIndex -= 1
             Next
             ' Clears this slot once all its possibilities are tried, so shallower slots continue
             ' with it empty.
@@ -54,8 +56,6 @@ Public Class BlindForce(Of fixedObject, distributedObject, container As iContain
             ' no loop, so nothing from that row reaches the buffer.
             buffer.Add(probabilityLine)
         End If
-
-        m_ProbabilityLineIndex -= 1
     End Sub
 End Class
 
@@ -104,13 +104,12 @@ Public Class EnhancedBlindForce(Of fixedObject, distributedObject, container As 
                 conItem.DistributedObject = possibilities(i)
                 m_ProbabilityLineIndex += 1
                 Me.Start()
+                m_ProbabilityLineIndex -= 1
             Next
             conItem.DistributedObject = Nothing
         Else
             m_Buffer.Add(m_ProbabilityLine)
         End If
-
-        m_ProbabilityLineIndex -= 1
     End Sub
 End Class
 

@@ -42,12 +42,14 @@ Public Class BlindForce2(Of fixedObject, distributedObject, container As iContai
                 conItem.SetFirstDistributedObject(possibilities(i))
                 m_ProbabilityLineIndex += 1
                 Me.Start(probabilityLine, buffer)
+                m_ProbabilityLineIndex -= 1
                 For i = 1 To possibilitiesCount - 1
                     conItem.DistributedObject = possibilities(i)
-                    ' Balanced by the decrement at the end of the recursive call, so each pass
-                    ' returns to this slot.
+                    ' Balanced by the decrement after the recursive call, so each pass returns to
+                    ' this slot and a finished or cancelled search leaves the index at 0.
                     m_ProbabilityLineIndex += 1
                     Me.Start(probabilityLine, buffer)
+                    m_ProbabilityLineIndex -= 1
                 Next
                 ' Called only after every possibility of this slot has been tried.
                 conItem.ResetDistributedObjectToNothing()
@@ -55,8 +57,6 @@ Public Class BlindForce2(Of fixedObject, distributedObject, container As iContai
         Else
             buffer.Add(probabilityLine)
         End If
-
-        m_ProbabilityLineIndex -= 1
     End Sub
 End Class
 
@@ -110,18 +110,18 @@ Public Class EnhancedBlindForce2(Of fixedObject, distributedObject, container As
                 conItem.SetFirstDistributedObject(possibilities(i))
                 m_ProbabilityLineIndex += 1
                 Me.Start()
+                m_ProbabilityLineIndex -= 1
                 For i = 1 To possibilitiesCount - 1
                     conItem.DistributedObject = possibilities(i)
                     m_ProbabilityLineIndex += 1
                     Me.Start()
+                    m_ProbabilityLineIndex -= 1
                 Next
                 conItem.ResetDistributedObjectToNothing()
             End If
         Else
             m_Buffer.Add(Me.InnerProbabilityLine)
         End If
-
-        m_ProbabilityLineIndex -= 1
     End Sub
 End Class
 

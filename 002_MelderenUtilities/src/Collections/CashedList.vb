@@ -337,18 +337,19 @@ Namespace Collections
             Else
                 Dim LocalIndex As Integer
                 ' Example: source a,B,c,D with only B and D matching. View index 1 maps to source
-                ' index 3. The index must name an existing match, otherwise the loop ends with
-                ' nothing inserted.
+                ' index 3. An index past the last match, such as Count, appends to the source.
                 For g As Integer = 0 To m_SourceList.Count - 1
                     If m_Comparer(m_SourceList(g)) = True Then
                         If LocalIndex = index Then
                             m_SourceList.Insert(g, item)
                             LocalCash.Insert(index, item)
-                            Exit For
+                            Exit Sub
                         End If
                         LocalIndex += 1
                     End If
                 Next
+                LocalCash.Insert(index, item)
+                m_SourceList.Add(item)
             End If
         End Sub
 

@@ -72,7 +72,7 @@ Namespace Collections
 
     Public Overridable Function Remove(ByVal item As t) As Boolean Implements iCollection(Of t).Remove
         Dim res As Boolean = m_Col.Remove(item)
-        OnItemRemovedEvent(item)
+        If res Then OnItemRemovedEvent(item)
         Return res
     End Function
 

@@ -65,10 +65,10 @@ Namespace Collections
     Public Overridable Function Remove(ByVal item As t) As Boolean Implements iCollection(Of t).Remove
         Dim res As Boolean
         ' The index is read before removal, since afterwards the item is no longer at that
-        ' position; it is -1 when the item is not in the list.
+        ' position. An item that is not in the list raises no event.
         Dim index As Integer = m_List.IndexOf(item)
         res = m_List.Remove(item)
-        Me.RaiseItemRemovedEvent(item, index)
+        If res Then Me.RaiseItemRemovedEvent(item, index)
         Return res
     End Function
 
@@ -141,12 +141,87 @@ End Class
     Inherits EventedListWrapper(Of Object)
 
     ''' <summary>
-    ''' The list is converted to IList(Of Object) when passed on, so a list that does not implement
-    ''' that generic interface fails the conversion.
+    ''' The list is passed on through ObjectList, so any non-generic list can be wrapped.
     ''' </summary>
     Public Sub New(ByVal list As IList)
-        MyBase.New(list)
+        MyBase.New(New ObjectList(list))
     End Sub
+
+    ''' <summary>
+    ''' Reads and writes a non-generic list as an IList(Of Object); every member forwards to it.
+    ''' </summary>
+    <Serializable()> Private Class ObjectList
+        Implements IList(Of Object)
+
+        Private m_List As IList
+
+        Public Sub New(ByVal list As IList)
+            m_List = list
+        End Sub
+
+        Public Sub Add(ByVal item As Object) Implements ICollection(Of Object).Add
+            m_List.Add(item)
+        End Sub
+
+        Public Sub Clear() Implements ICollection(Of Object).Clear
+            m_List.Clear()
+        End Sub
+
+        Public Function Contains(ByVal item As Object) As Boolean Implements ICollection(Of Object).Contains
+            Return m_List.Contains(item)
+        End Function
+
+        Public Sub CopyTo(ByVal array() As Object, ByVal arrayIndex As Integer) Implements ICollection(Of Object).CopyTo
+            m_List.CopyTo(array, arrayIndex)
+        End Sub
+
+        Public ReadOnly Property Count() As Integer Implements ICollection(Of Object).Count
+            Get
+                Return m_List.Count
+            End Get
+        End Property
+
+        Public ReadOnly Property IsReadOnly() As Boolean Implements ICollection(Of Object).IsReadOnly
+            Get
+                Return m_List.IsReadOnly
+            End Get
+        End Property
+
+        Public Function Remove(ByVal item As Object) As Boolean Implements ICollection(Of Object).Remove
+            Dim index As Integer = m_List.IndexOf(item)
+            If index >= 0 Then m_List.RemoveAt(index)
+            Return index >= 0
+        End Function
+
+        Public Function GetEnumerator() As IEnumerator(Of Object) Implements IEnumerable(Of Object).GetEnumerator
+            Return m_List.Cast(Of Object)().GetEnumerator()
+        End Function
+
+        Private Function GetEnumeratorObject() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return m_List.GetEnumerator
+        End Function
+
+        Public Function IndexOf(ByVal item As Object) As Integer Implements IList(Of Object).IndexOf
+            Return m_List.IndexOf(item)
+        End Function
+
+        Public Sub Insert(ByVal index As Integer, ByVal item As Object) Implements IList(Of Object).Insert
+            m_List.Insert(index, item)
+        End Sub
+
+        Public Property Item(ByVal index As Integer) As Object Implements IList(Of Object).Item
+            Get
+                Return m_List.Item(index)
+            End Get
+            Set(ByVal value As Object)
+                m_List.Item(index) = value
+            End Set
+        End Property
+
+        Public Sub RemoveAt(ByVal index As Integer) Implements IList(Of Object).RemoveAt
+            m_List.RemoveAt(index)
+        End Sub
+    End Class
 
 End Class
 

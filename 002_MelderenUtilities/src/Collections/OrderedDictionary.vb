@@ -108,6 +108,7 @@ Namespace Collections
 
         Private Function Remove(ByVal item As ItemGrade(Of t)) As Boolean Implements System.Collections.Generic.ICollection(Of ItemGrade(Of t)).Remove
             Dim index As Integer = Me.IndexOf(item)
+            If index < 0 Then Return False
             Me.RemoveAt(index)
             Return True
         End Function
@@ -116,9 +117,9 @@ Namespace Collections
         ''' Remove an item by its value
         ''' </summary>
         Public Function Remove(ByVal item As t) As Boolean
-            ' The item must be present. A missing item gives -1, and RemoveAt then fails on
-            ' m_List.Item(-1).
+            ' A missing item gives -1 and answers False.
             Dim index As Integer = Me.IndexOf(item)
+            If index < 0 Then Return False
             Me.RemoveAt(index)
             Return True
         End Function

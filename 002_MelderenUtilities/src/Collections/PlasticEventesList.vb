@@ -45,11 +45,11 @@ Namespace Collections
     End Property
 
     Public Function Remove(ByVal item As t) As Boolean Implements ICollection(Of t).Remove
-        ' Read before removal, while the item is still at that position; -1 when the item is
-        ' absent.
+        ' Read before removal, while the item is still at that position. An absent item raises
+        ' no event.
         Dim index As Integer = m_List.IndexOf(item)
         Dim res As Boolean = m_List.Remove(item)
-        RaiseEvent ItemRemoved(Me, NewItemEventArgs(item, index))
+        If res Then RaiseEvent ItemRemoved(Me, NewItemEventArgs(item, index))
         Return res
     End Function
 

@@ -22,9 +22,9 @@ Namespace Collections
 
         Public Overrides Sub Add(ByVal item As t)
             MyBase.Add(item)
-            ' IndexOf returns the first equal item. With duplicates, the reported index can differ
-            ' from the position of the appended item.
-            Me.InnerReportReceiver.ItemAdded(New ReportingListReport(Of t)(UnderlyingList.IndexOf(item), item))
+            ' Count - 1 is the appended item's position, also when an equal item is already in the
+            ' list.
+            Me.InnerReportReceiver.ItemAdded(New ReportingListReport(Of t)(UnderlyingList.Count - 1, item))
         End Sub
 
         Public Overrides Sub Insert(ByVal index As Integer, ByVal item As t)
@@ -35,7 +35,7 @@ Namespace Collections
         Public Overrides Function Remove(ByVal item As t) As Boolean
             Dim index As Integer = UnderlyingList.IndexOf(item)
             Dim removed As Boolean = MyBase.Remove(item)
-            Me.InnerReportReceiver.ItemRemoved(New ReportingListReport(Of t)(index, item))
+            If removed Then Me.InnerReportReceiver.ItemRemoved(New ReportingListReport(Of t)(index, item))
             Return removed
         End Function
 

@@ -31,7 +31,7 @@ Namespace Collections
             Next
         End Sub
         Overridable Function Contains(ByVal item As t) As Boolean Implements ICollection(Of t).Contains
-            Return m_Col.Contains(item)
+            Return m_Col.Contains(item) AndAlso m_Comparer(item, m_Parent)
         End Function
         Overridable Sub CopyTo(ByVal array() As t, ByVal arrayIndex As Integer) Implements ICollection(Of t).CopyTo
             Dim itmList As List(Of t) = GetItemList()

@@ -100,8 +100,8 @@ Namespace Collections.Parent_ItemList_Item
             Dim itemIndex As Integer = MyBase.IndexOf(item)
             Dim deleted As Boolean = m_ItemList.Delete(item)
 
-            ' This event is raised whatever Delete returns.
-            RaiseItemRemovedEvent(item, itemIndex)
+            ' This event is raised only when Delete removed the item.
+            If deleted Then RaiseItemRemovedEvent(item, itemIndex)
             AfterDeleting(item)
             Return deleted
         End Function
