@@ -11,7 +11,7 @@ Public Class UnitAttribute
     ''' Drawing.Image comes from System.Drawing, so this library must reference that assembly.
     ''' </summary>
     Private m_Photo As Drawing.Image
-    Private Copyright As String
+    Private m_Copyright As String
     Private m_Company As String
 
 End Class

@@ -9,7 +9,7 @@ Public Class ParentItemListItemTests
             MyBase.New(source, Function(item) True)
         End Sub
 
-        Protected Overrides Sub RefreshOtherDTSPcs(ByVal item As String)
+        Protected Overrides Sub RefreshOtherItemLists(ByVal item As String)
             Log.Add("refresh " & item)
         End Sub
     End Class
@@ -40,7 +40,7 @@ Public Class ParentItemListItemTests
             Detached.Add(item)
         End Sub
 
-        Protected Overrides Sub RefreshOtherDTSPcs(ByVal item As String)
+        Protected Overrides Sub RefreshOtherItemLists(ByVal item As String)
         End Sub
     End Class
 

@@ -37,14 +37,14 @@ Namespace Collections
             Else
                 ' If no higher grade exists, the item is appended at the end.
                 index = m_List.Count
-                Dim negativeIndexes As Boolean
+                Dim higherGradeFound As Boolean
                 Dim indexesList As New List(Of Integer)
                 For Each kv As KeyValuePair(Of Integer, Integer) In m_GradesIndexDic
                     ' The dictionary enumerates keys in ascending order, so the first higher grade
                     ' found marks the insertion point. Every higher grade shifts by one.
                     If grade < kv.Key Then
-                        If negativeIndexes = False Then
-                            negativeIndexes = True
+                        If higherGradeFound = False Then
+                            higherGradeFound = True
                             index = kv.Value
                         End If
                         indexesList.Add(kv.Key)
@@ -321,7 +321,7 @@ Namespace Collections
             End Set
         End Property
         Private m_OrderedList As OrderedDictionary(Of t)
-        Friend Property _OrderedList() As OrderedDictionary(Of t)
+        Friend Property OrderedList() As OrderedDictionary(Of t)
             Get
                 Return m_OrderedList
             End Get

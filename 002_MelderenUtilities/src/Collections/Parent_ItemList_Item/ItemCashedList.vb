@@ -16,12 +16,12 @@ Public MustInherit Class ItemCashedList(Of t)
     ''' Called after each change made through this list; only the derived class knows the other
     ''' views of the item.
     ''' </summary>
-    Protected MustOverride Sub RefreshOtherDTSPcs(ByVal item As t)
+    Protected MustOverride Sub RefreshOtherItemLists(ByVal item As t)
 
     Public Overrides Sub Add(ByVal item As t)
 
         MyBase.Add(item)
-        Me.RefreshOtherDTSPcs(item)
+        Me.RefreshOtherItemLists(item)
 
     End Sub
 
@@ -29,7 +29,7 @@ Public MustInherit Class ItemCashedList(Of t)
         ByVal index As Int32, ByVal item As t)
 
         MyBase.Insert(index, item)
-        Me.RefreshOtherDTSPcs(item)
+        Me.RefreshOtherItemLists(item)
 
     End Sub
 
@@ -38,7 +38,7 @@ Public MustInherit Class ItemCashedList(Of t)
         ' Read the item before removing it, because afterwards the index no longer points to it.
         Dim item As t = Me.Item(index)
         MyBase.RemoveAt(index)
-        Me.RefreshOtherDTSPcs(item)
+        Me.RefreshOtherItemLists(item)
 
     End Sub
 
@@ -66,7 +66,7 @@ Public MustInherit Class ItemCashedList(Of t)
 
         Dim res As Boolean = MyBase.Remove(item)
         ' The refresh runs even when Remove found nothing to remove.
-        Me.RefreshOtherDTSPcs(item)
+        Me.RefreshOtherItemLists(item)
         Return res
 
     End Function
