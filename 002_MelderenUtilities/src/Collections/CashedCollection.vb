@@ -43,8 +43,7 @@ Namespace Collections
 
         Public Sub Clear() Implements System.Collections.Generic.ICollection(Of t).Clear
             ' Only the items of the copy leave the source; those the comparer rejects stay.
-            Dim itmList As List(Of t) = GetItemList()
-            For Each subject As t In itmList
+            For Each subject As t In GetItemList()
 
                 UnderlyingCollection.Remove(subject)
             Next
@@ -148,8 +147,7 @@ Namespace Collections
         End Sub
 
         Public Sub Clear() Implements System.Collections.Generic.ICollection(Of t).Clear
-            Dim itmList As List(Of t) = GetItemList()
-            For Each subject As t In itmList
+            For Each subject As t In GetItemList()
 
                 UnderlyingCollection.Remove(subject)
             Next

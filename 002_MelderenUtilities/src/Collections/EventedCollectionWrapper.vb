@@ -34,14 +34,14 @@ Namespace Collections
 
 
     'Strongly Typed imlementation
-    Public Overridable Sub Add(ByVal item As t) Implements iCollection(Of t).Add
+    Public Overridable Sub Add(ByVal item As t) Implements ICollection(Of t).Add
         m_Col.Add(item)
         ' Raised only after the underlying Add returns; if Add throws, no event is raised, and
         ' handlers see the item already present.
         OnItemAddedEvent(item)
     End Sub
 
-    Public Overridable Sub Clear() Implements iCollection(Of t).Clear
+    Public Overridable Sub Clear() Implements ICollection(Of t).Clear
         m_Col.Clear()
         ' Only Cleared is raised, with no ItemRemoved per item, so listeners tracking items must
         ' handle it separately.
@@ -49,34 +49,34 @@ Namespace Collections
 
     End Sub
 
-    Public Overridable Function Contains(ByVal item As t) As Boolean Implements iCollection(Of t).Contains
+    Public Overridable Function Contains(ByVal item As t) As Boolean Implements ICollection(Of t).Contains
         Return m_Col.Contains(item)
     End Function
 
-    Public Overridable Sub CopyTo(ByVal array() As t, ByVal arrayIndex As Integer) Implements iCollection(Of t).CopyTo
+    Public Overridable Sub CopyTo(ByVal array() As t, ByVal arrayIndex As Integer) Implements ICollection(Of t).CopyTo
         m_Col.CopyTo(array, arrayIndex)
 
     End Sub
 
-    Public Overridable ReadOnly Property Count() As Integer Implements iCollection(Of t).Count
+    Public Overridable ReadOnly Property Count() As Integer Implements ICollection(Of t).Count
         Get
             Return m_Col.Count
         End Get
     End Property
 
-    Public Overridable ReadOnly Property IsReadOnly() As Boolean Implements iCollection(Of t).IsReadOnly
+    Public Overridable ReadOnly Property IsReadOnly() As Boolean Implements ICollection(Of t).IsReadOnly
         Get
             Return m_Col.IsReadOnly
         End Get
     End Property
 
-    Public Overridable Function Remove(ByVal item As t) As Boolean Implements iCollection(Of t).Remove
+    Public Overridable Function Remove(ByVal item As t) As Boolean Implements ICollection(Of t).Remove
         Dim res As Boolean = m_Col.Remove(item)
         If res Then OnItemRemovedEvent(item)
         Return res
     End Function
 
-    Public Overridable Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements iCollection(Of t).GetEnumerator
+    Public Overridable Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements ICollection(Of t).GetEnumerator
 
         Return m_Col.GetEnumerator
     End Function

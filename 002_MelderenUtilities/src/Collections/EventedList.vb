@@ -28,41 +28,41 @@ Namespace Collections
 
     ''Strongly Typed imlementation
 
-    Public Overridable Sub Add(ByVal item As t) Implements iCollection(Of t).Add
+    Public Overridable Sub Add(ByVal item As t) Implements ICollection(Of t).Add
         m_List.Add(item)
         ' Count - 1 is the new item's position only if the wrapped list appends on Add.
         Me.RaiseItemAddedEvent(item, m_List.Count - 1)
     End Sub
 
 
-    Public Overridable Sub Clear() Implements iCollection(Of t).Clear
+    Public Overridable Sub Clear() Implements ICollection(Of t).Clear
         m_List.Clear()
         ' Only Cleared is raised; listeners get no ItemRemoved for the items that were in the
         ' list.
         Me.RaiseClearedEvent()
     End Sub
 
-    Public Overridable Function Contains(ByVal item As t) As Boolean Implements iCollection(Of t).Contains
+    Public Overridable Function Contains(ByVal item As t) As Boolean Implements ICollection(Of t).Contains
         Return m_List.Contains(item)
     End Function
 
-    Public Overridable Sub CopyTo(ByVal array() As t, ByVal arrayIndex As Integer) Implements iCollection(Of t).CopyTo
+    Public Overridable Sub CopyTo(ByVal array() As t, ByVal arrayIndex As Integer) Implements ICollection(Of t).CopyTo
         m_List.CopyTo(array, arrayIndex)
     End Sub
 
-    Public Overridable ReadOnly Property Count() As Integer Implements iCollection(Of t).Count
+    Public Overridable ReadOnly Property Count() As Integer Implements ICollection(Of t).Count
         Get
             Return m_List.Count
         End Get
     End Property
 
-    Public Overridable ReadOnly Property IsReadOnly() As Boolean Implements iCollection(Of t).IsReadOnly
+    Public Overridable ReadOnly Property IsReadOnly() As Boolean Implements ICollection(Of t).IsReadOnly
         Get
             Return m_List.IsReadOnly
         End Get
     End Property
 
-    Public Overridable Function Remove(ByVal item As t) As Boolean Implements iCollection(Of t).Remove
+    Public Overridable Function Remove(ByVal item As t) As Boolean Implements ICollection(Of t).Remove
         Dim res As Boolean
         ' The index is read before removal, since afterwards the item is no longer at that
         ' position. An item that is not in the list raises no event.
@@ -72,7 +72,7 @@ Namespace Collections
         Return res
     End Function
 
-    Public Overridable Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements iCollection(Of t).GetEnumerator
+    Public Overridable Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements ICollection(Of t).GetEnumerator
         Return m_List.GetEnumerator
     End Function
 

@@ -24,9 +24,7 @@ Namespace Collections
         Overridable Sub Clear() Implements ICollection(Of t).Clear
             ' A copy is looped over because removing from the source while enumerating it would
             ' invalidate the source's enumerator.
-            Dim list As List(Of t) = GetItemList()
-
-            For Each itm As t In list
+            For Each itm As t In GetItemList()
                 m_Col.Remove(itm)
             Next
         End Sub
@@ -34,8 +32,7 @@ Namespace Collections
             Return m_Col.Contains(item) AndAlso m_Comparer(item, m_Parent)
         End Function
         Overridable Sub CopyTo(ByVal array() As t, ByVal arrayIndex As Integer) Implements ICollection(Of t).CopyTo
-            Dim itmList As List(Of t) = GetItemList()
-            itmList.CopyTo(array, arrayIndex)
+            GetItemList().CopyTo(array, arrayIndex)
         End Sub
 
         Private Function GetItemList() As List(Of t)
@@ -54,7 +51,7 @@ Namespace Collections
             Get
                 Dim i As Integer
                 For Each itm As t In Me
-                    i += +1
+                    i += 1
                 Next
                 Return i
             End Get
@@ -71,8 +68,7 @@ Namespace Collections
         End Function
 
         Overridable Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of t) Implements System.Collections.Generic.IEnumerable(Of t).GetEnumerator
-            Dim e As New Enumerator(m_Col.GetEnumerator, m_Parent, m_Comparer)
-            Return e
+            Return New Enumerator(m_Col.GetEnumerator, m_Parent, m_Comparer)
         End Function
         Private Function GetEnumerator1() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
             Return GetEnumerator()
@@ -147,12 +143,10 @@ Namespace Collections
                 Me.disposedValue = True
             End Sub
 
-#Region " IDisposable Support "
             Overridable Sub Dispose() Implements IDisposable.Dispose
                 Dispose(True)
                 GC.SuppressFinalize(Me)
             End Sub
-#End Region
 #End Region
 
         End Class

@@ -11,7 +11,7 @@ Namespace Collections.Parent_ItemList_Item
     '''   the parent that is representd by this class (the instance)
     ''' All non-consistent methods are overriden to perform in a clean way.
     ''' </remarks>
-    <Serializable()> Public MustInherit Class ItemListWrapperBase(Of t, itemEventArgsType As IListItemEventArgs(Of t), itemChangedEventArgsType As IItemChangedEventArgs(Of t))
+    <Serializable()> Public MustInherit Class ItemListWrapperBase(Of t, itemEventArgsType As iListItemEventArgs(Of t), itemChangedEventArgsType As iItemChangedEventArgs(Of t))
         Inherits EventedListWrapper(Of t, itemEventArgsType)
         Implements iMultipleParentsEventedItemList(Of t, itemEventArgsType, itemChangedEventArgsType)
 
@@ -88,9 +88,9 @@ Namespace Collections.Parent_ItemList_Item
         ''' </summary>
         Public Overrides Sub RemoveAt(ByVal index As Integer)
             Dim item As t = MyBase.Item(index)
-            BeforeRemoving(CType(item, t))
+            BeforeRemoving(item)
             MyBase.RemoveAt(index)
-            AfterRemoving(CType(item, t))
+            AfterRemoving(item)
         End Sub
         Public Function Delete(ByVal item As t) As Boolean Implements iMultipleParentsItemList(Of t).Delete
             BeforeDeleting(item)
