@@ -16,17 +16,13 @@ namespace Formats
             // the array.
             if (UM.FindUnits(FolderPath, typeof(ISubtitleFormat)) == null) return new Formatwrapper[0];
             Type[] types = UM.FindUnits(FolderPath, typeof(ISubtitleFormat));
-            Formatwrapper[] Format = new Formatwrapper[types.Length];
+            Formatwrapper[] formats = new Formatwrapper[types.Length];
 
-            Formatwrapper formatwrapper;
-
-            for (int i1 = 0; i1 < types.Length; i1++)
+            for (int i = 0; i < types.Length; i++)
             {
-                Type t = types[i1];
-                formatwrapper = new Formatwrapper(t);
-                Format[i1] = formatwrapper;
+                formats[i] = new Formatwrapper(types[i]);
             }
-            return Format;
+            return formats;
         }
     }
 
