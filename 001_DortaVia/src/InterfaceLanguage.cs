@@ -1128,7 +1128,7 @@ namespace DortaVia
 
                         // Only the exact text "Yes" turns on right to left; "yes", an empty value
                         // or any other text means No.
-                        if (XMLLanguageFile.Value.ToString() == "Yes")
+                        if (XMLLanguageFile.Value == "Yes")
                         {
                             _RightToLeftLayout = RightToLeftLanguage.Yes;
                         }
