@@ -1103,7 +1103,6 @@ namespace DortaVia
 
                         if (XMLLanguageFile.Value == "1.0.0.0")
                         {
-                            XMLLanguageFile.Close();
                             return;
                         }
 
@@ -2250,7 +2249,6 @@ namespace DortaVia
                         // Set only after the whole file was read without an early return.
                         _Ok = true;
                 }
-                XMLLanguageFile.Close();
                 }
                 #endregion
             }
